@@ -68,6 +68,7 @@ Public Class options
         Dim Interfaces As Net.NetworkInformation.NetworkInterface()
         Dim counter As Integer
         gintNIC = My.Settings.NIC
+        chkMinimize.Checked = My.Settings.minimize
         TreeView1.Nodes.Clear()
         cmbNIC.Items.Clear()
         Interfaces = Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces
