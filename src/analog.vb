@@ -9,10 +9,10 @@ Public Class analog
     Public sub refresh()
         ' Reads only the first adapter the system lists, not the sum of all adapters.
         dim ipv4i = NetworkInterface.GetAllNetworkInterfaces()(0).GetIPv4Statistics()
-        received = ipv4i.BytesReceived
-        sent = ipv4i.BytesSent
         received2 = received
         sent2 = sent
+        received = ipv4i.BytesReceived
+        sent = ipv4i.BytesSent
     End Sub
     ''' <summary>
     ''' Handles Load as well as Tick, so the first reading is taken when the form opens rather than
@@ -25,8 +25,8 @@ Public Class analog
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = My.Application.Info.ProductName
         Call Timer1.Start()
-        ' Each pass overwrites the totals, so the last listed adapter's counters remain.
-        For Each item In networkInterfaceList
+        ' The first reading comes from the first adapter, the one refresh reads.
+        For Each item In networkInterfaceList.Take(1)
             Dim ipv4i As IPv4InterfaceStatistics = item.GetIPv4Statistics()
             received2 = ipv4i.BytesReceived
             sent2 = ipv4i.BytesSent
@@ -37,6 +37,7 @@ Public Class analog
         If e.KeyCode = Keys.F1 Then
             Dim AboutBox As New AboutBox()
             Call AboutBox.ShowDialog()
+            Call AboutBox.Dispose()
         End If
     End Sub
 End Class

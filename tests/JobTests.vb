@@ -144,6 +144,13 @@ Public Class JobTests
         Assert.Equal("Netstat", Forms.analog.Text)
         Assert.NotNull(Forms.analog.BackgroundImage)
         Assert.NotNull(Forms.analog.downNeedle.Image)
+        ' A reading keeps the one before it, so what passed in between is their difference.
+        Dim reading = Function(name As String) CLng(GetType(Global.Netstat.analog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.analog))
+        Using udp As New UdpClient()
+            udp.Send(New Byte(999) {}, 1000, New IPEndPoint(IPAddress.Loopback, 9))
+        End Using
+        Forms.analog.refresh()
+        Assert.InRange(reading("sent") - reading("sent2"), 1000, Long.MaxValue)
         Forms.analog.Close()
         Forms.Form1 = Nothing
     End Sub
