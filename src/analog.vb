@@ -22,7 +22,7 @@ Public Class analog
         Call refresh()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub analog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = My.Application.Info.ProductName
         Call Timer1.Start()
         ' The first reading comes from the first adapter, the one refresh reads.
@@ -33,7 +33,7 @@ Public Class analog
         Next
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub analog_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F1 Then
             Dim AboutBox As New AboutBox()
             Call AboutBox.ShowDialog()
