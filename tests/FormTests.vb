@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Each job of the program, through its forms as the program opens them (its default instances).
-Public Class JobTests
+' Each use of the program, through its forms as the program opens them (its default instances).
+Public Class FormTests
     Private Shared ReadOnly Forms As Global.Netstat.My.MyProject.MyForms = Global.Netstat.My.MyProject.Forms
     Private Shared ReadOnly Settings As Global.Netstat.My.MySettings = Global.Netstat.My.MySettings.Default
 
